@@ -70,7 +70,7 @@ Public Class ClassDATA
         For i = 0 To 行数 - 1
 
             For j = 0 To 列数 - 1
-                test = Dt(i)(j)
+                test = Dt.Rows(i)(j)
                 ' An unset entry has length 0; strict < keeps the first of equally long texts.
                 If Len(最大長文字(j)) < Len(test) Then
                     最大長文字(j) = test
@@ -81,6 +81,7 @@ Public Class ClassDATA
     Public Sub newTable(列数 As Integer)
 
         ' Adding the same table name twice throws, so delTable must run before another load.
+        If Dt IsNot Nothing Then delTable()
         Dt = Ds.Tables.Add("参照表")
 
         For j = 0 To 列数 - 1

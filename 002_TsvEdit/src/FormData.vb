@@ -32,7 +32,11 @@ Public Class FormData
         Me.Text = fileName
 
         表.read参照表(fileName)
+        ' Mono's grid throws when it sizes AllCells columns while binding, so the mode is set after.
+        Dim mode As DataGridViewAutoSizeColumnsMode = DataGridView1.AutoSizeColumnsMode
+        DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         Me.DataGridView1.DataSource = 表.Dt
+        DataGridView1.AutoSizeColumnsMode = mode
     End Sub
 
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
