@@ -133,7 +133,7 @@ Public Class FormMain
         入力文字種別 = GetEncoding(基本情報("入力文字種別"))
         出力文字種別 = GetEncoding(基本情報("出力文字種別"))
         辞書文字種別 = GetEncoding(基本情報("辞書文字種別"))
-        indexhtmlPath = 基本combine(基本情報(""))
+        indexhtmlPath = 基本combine(基本情報("indexhtmlPath"))
         ボタン表示()
 
     End Sub

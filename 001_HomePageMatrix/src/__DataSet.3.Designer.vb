@@ -407,9 +407,12 @@ Partial Public Class 設定DataSet
                     ByVal C辞書名 As String,  _
                     ByVal C分割して辞書を作成する As Boolean,  _
                     ByVal DataColumn1 As String,  _
-                    ByVal C分離記号 As String) As 設定DataSet.F複写Row
+                    ByVal C分離記号 As String,  _
+                    ByVal D辞書ファイル As String,  _
+                    ByVal D対象指定列 As String,  _
+                    ByVal D置換指定列 As String) As 設定DataSet.F複写Row
             Dim rowF複写Row As F複写Row = CType(Me.NewRow,F複写Row)
-            Dim columnValuesArray() As Object = New Object() {ID, 名前, 一括処理対象, 抽出指定, 元フォルダ, 先フォルダ, サブフォルダ処理, 複写方式, 複写条件, 削除指定, Bファイル番号書式, Bファイル名を連番化する, B辞書を作成する, B辞書名, B分割して辞書を作成する, B分離記号, Cフォルダ番号書式, Cフォルダ名を連番化する, C辞書を作成する, C辞書名, C分割して辞書を作成する, DataColumn1, C分離記号}
+            Dim columnValuesArray() As Object = New Object() {ID, 名前, 一括処理対象, 抽出指定, 元フォルダ, 先フォルダ, サブフォルダ処理, 複写方式, 複写条件, 削除指定, Bファイル番号書式, Bファイル名を連番化する, B辞書を作成する, B辞書名, B分割して辞書を作成する, B分離記号, Cフォルダ番号書式, Cフォルダ名を連番化する, C辞書を作成する, C辞書名, C分割して辞書を作成する, DataColumn1, C分離記号, D辞書ファイル, D対象指定列, D置換指定列}
             rowF複写Row.ItemArray = columnValuesArray
             Me.Rows.Add(rowF複写Row)
             Return rowF複写Row
@@ -461,6 +464,9 @@ Partial Public Class 設定DataSet
             Me.columnC分割して辞書を作成する = MyBase.Columns("C分割して辞書を作成する")
             Me.columnDataColumn1 = MyBase.Columns("DataColumn1")
             Me.columnC分離記号 = MyBase.Columns("C分離記号")
+            Me.columnD辞書ファイル = MyBase.Columns("D辞書ファイル")
+            Me.columnD対象指定列 = MyBase.Columns("D対象指定列")
+            Me.columnD置換指定列 = MyBase.Columns("D置換指定列")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -512,6 +518,12 @@ Partial Public Class 設定DataSet
             MyBase.Columns.Add(Me.columnDataColumn1)
             Me.columnC分離記号 = New Global.System.Data.DataColumn("C分離記号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnC分離記号)
+            Me.columnD辞書ファイル = New Global.System.Data.DataColumn("D辞書ファイル", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD辞書ファイル)
+            Me.columnD対象指定列 = New Global.System.Data.DataColumn("D対象指定列", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD対象指定列)
+            Me.columnD置換指定列 = New Global.System.Data.DataColumn("D置換指定列", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD置換指定列)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true

@@ -1067,10 +1067,10 @@ Module Module1
         Catch ex As System.Exception
             MsgBox(ex.Message, , "ショートカットターゲット獲得")
         Finally
-            If myShortcut IsNot Nothing Then
+            If myShortcut IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(myShortcut) Then
                 System.Runtime.InteropServices.Marshal.ReleaseComObject(myShortcut)
             End If
-            If myShell IsNot Nothing Then
+            If myShell IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(myShell) Then
                 System.Runtime.InteropServices.Marshal.ReleaseComObject(myShell)
             End If
         End Try
