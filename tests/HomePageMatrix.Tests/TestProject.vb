@@ -6,13 +6,62 @@ Imports System.Reflection
 Module TestProject
     Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Public Function NewFolder() As String
+    Public Function NewFolder(ParamArray subfolders() As String) As String
         Dim d = Path.Combine(Path.GetTempPath(), "hpm-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(d)
+        For Each s In subfolders
+            Directory.CreateDirectory(Path.Combine(d, s))
+        Next
         Return d
     End Function
 
+    ''' <summary>A projects folder with p1 and p2 and a shortcut third.lnk to a project folder elsewhere.</summary>
+    Public Function NewProjects() As String
+        Dim d = NewFolder("p1", "p2")
+        WriteShortcut(Path.Combine(d, "third.lnk"), NewFolder())
+        Global.HomePageMatrix.My.MySettings.Default.projectsFolder = d
+        Return d
+    End Function
+
+    ''' <summary>A .lnk whose LinkInfo holds only the local base path, as Windows writes for a folder.</summary>
+    Public Sub WriteShortcut(lnk As String, target As String)
+        Dim basePath = Text.Encoding.Default.GetBytes(target & vbNullChar)
+        Dim info As New List(Of Byte)
+        ' Size, header size, flags, volume ID, base path, network link and suffix offsets, then the volume ID.
+        For Each v In {0, &H1C, 1, &H1C, &H2D, 0, &H2D + basePath.Length, &H11, 3, 0, &H10}
+            info.AddRange(BitConverter.GetBytes(v))
+        Next
+        info.Add(0)
+        info.AddRange(basePath)
+        info.Add(0)
+        Dim infoBytes = info.ToArray()
+        BitConverter.GetBytes(infoBytes.Length).CopyTo(infoBytes, 0)
+        Dim header(&H4B) As Byte
+        header(0) = &H4C
+        header(&H14) = 2
+        File.WriteAllBytes(lnk, header.Concat(infoBytes).Concat(New Byte(3) {}).ToArray())
+    End Sub
+
     Public Function CallPrivate(target As Object, name As String, ParamArray args() As Object) As Object
         Return target.GetType().GetMethod(name, Hidden).Invoke(target, args)
+    End Function
+
+    Public Function Field(target As Object, name As String) As Object
+        Return target.GetType().GetField(name, Hidden).GetValue(target)
+    End Function
+
+    ''' <summary>Runs act on the next form of type T that a modal loop shows; act closes it.</summary>
+    Public Function WhenShown(Of T As Form)(act As Action(Of T)) As Timer
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(o) Not before.Contains(o))
+                                If f IsNot Nothing AndAlso f.Visible Then
+                                    tm.Stop()
+                                    act(f)
+                                End If
+                            End Sub
+        tm.Start()
+        Return tm
     End Function
 End Module
