@@ -601,15 +601,14 @@ Class Html生成
         Dim cmdpath As String = 省略パス解析(fpath)
         If kmode = "" Then kmode = "B"
 
-        '最新情報更新
-        参照最新日更新(F字引集(字引種別).検索辞書の更新日時)
-
         Dim ret As String
         If rev Then '2013/3/12
             ret = F字引集(字引種別).逆検索(cmdpath, val, kmode, ignor)
         Else
             ret = F字引集(字引種別).検索(cmdpath, val, kmode, ignor)
         End If
+        '最新情報更新
+        参照最新日更新(F字引集(字引種別).検索辞書の更新日時)
         If LOG.エラーがあった Then Return ""
 
         エラーメッセージ = "辞書ファイル:" & エラーpath表現(cmdpath) &
@@ -886,12 +885,14 @@ Class Html生成
         End If
         羅列tsv表mode = False
         羅列mode = False
-        ' The reference items' sort is cleared so later commands and the next page see them in
-        ' read order again.
+        ' The reference items' sort and filter are cleared so later commands and the next page see
+        ' all of them in read order again.
         If 参照Hmode Then
             参照H.setSort("")
+            参照H.setFilter("")
         Else
             参照F.setSort("")
+            参照F.setFilter("")
         End If
 
         Return sb1.ToString
