@@ -47,13 +47,13 @@ Public Class Form文字画像
         A設定.Mdel(ListBox1.SelectedIndex)
     End Sub
     Private Sub Button設定_Click(sender As Object, e As EventArgs) Handles Button設定.Click
-        処理("", False)
+        処理("設定", False)
     End Sub
     Private Sub Button文字画像作成_Click(sender As Object, e As EventArgs) Handles Button文字画像作成.Click
-        処理("", False)
+        処理("作成", False)
     End Sub
     Public Sub 一括処理()
-        処理("", True)
+        処理("作成", True)
     End Sub
     Public Sub 処理(処理区分 As String, 一括指令 As Boolean)
 

@@ -254,11 +254,6 @@ Public Class formファイル複写
         Next
 
 
-        If 複写方式 = "B" And Bファイル名を連番化する Then
-            ファイル辞書.作成()
-        End If
-
-
         '削除指定処理
 
         Select Case ComboBox削除指定.Text
@@ -299,6 +294,11 @@ Public Class formファイル複写
             Case Else
 
         End Select
+
+        ' Written after the delete step, which would otherwise remove it as a file the source lacks.
+        If 複写方式 = "B" And Bファイル名を連番化する Then
+            ファイル辞書.作成()
+        End If
 
         Dim フォルダ辞書 As New 辞書作成(先フォルダ, C辞書を作成する, C辞書名, C分割して辞書を作成する, C分離記号)
 
@@ -516,8 +516,8 @@ Public Class formファイル複写
 
             For i = 0 To oldNames.Count - 1
 
-                oldText = IO.Path.GetFileNameWithoutExtension( _
-                    CStr(oldNames(i)))
+                ' add receives file names without their extension and folder names as they are.
+                oldText = CStr(oldNames(i))
                 If 分割して辞書を作成する Then
                     ' In split mode each separator becomes a column. "A B" with separator " "
                     ' gives the line "01<TAB>A<TAB>B".
