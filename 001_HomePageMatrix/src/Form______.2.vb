@@ -250,7 +250,7 @@ Public Class Form縮小画像作成
                 ファイル名 = IO.Path.GetFileNameWithoutExtension(処理ファイル) & "." & 画像種別
             End If
 
-            Dim 生成ファイル As String = WriteDir & "\" & ファイル名
+            Dim 生成ファイル As String = IO.Path.Combine(WriteDir, ファイル名)
 
             Dim 処理すべき As Boolean = True
             Dim 更新日元 As Date = File.GetLastWriteTime(処理ファイル)
