@@ -27,16 +27,13 @@ Module Program
 
     Private Sub 作成(ByVal info As DataRow, ByVal encoding As Text.Encoding)
         Dim folder As String = CStr(info("出力フォルダ"))
+        Dim name As Integer = info("出力名列"), text As Integer = info("作成文列")
         IO.Directory.CreateDirectory(folder)
-        For Each line As String In IO.File.ReadAllText(CStr(info("処理対象")), encoding).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
-            Dim fields() As String = line.Split(vbTab)
-            Dim name As Integer = info("出力名列"), text As Integer = info("作成文列")
-            If name >= fields.Length OrElse text >= fields.Length Then Continue For
-            Using font As New Font(FontFamily.GenericSansSerif, 24)
-                Dim size As SizeF
-                Using measure As Graphics = Graphics.FromImage(New Bitmap(1, 1))
-                    size = measure.MeasureString(fields(text), font)
-                End Using
+        Using font As New Font(FontFamily.GenericSansSerif, 24), blank As New Bitmap(1, 1), measure As Graphics = Graphics.FromImage(blank)
+            For Each line As String In IO.File.ReadAllText(CStr(info("処理対象")), encoding).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+                Dim fields() As String = line.Split(vbTab)
+                If name >= fields.Length OrElse text >= fields.Length Then Continue For
+                Dim size As SizeF = measure.MeasureString(fields(text), font)
                 Using image As New Bitmap(Math.Max(1, CInt(Math.Ceiling(size.Width))), Math.Max(1, CInt(Math.Ceiling(size.Height))))
                     Using g As Graphics = Graphics.FromImage(image)
                         g.Clear(Color.White)
@@ -44,7 +41,7 @@ Module Program
                     End Using
                     image.Save(IO.Path.Combine(folder, fields(name) & ".png"), Imaging.ImageFormat.Png)
                 End Using
-            End Using
-        Next
+            Next
+        End Using
     End Sub
 End Module
