@@ -1,11 +1,7 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Folders made for one test, and the calls that reach private members.</summary>
+''' <summary>Folders and projects made for one test.</summary>
 Module TestProject
-    Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-
     Public Function NewFolder(ParamArray subfolders() As String) As String
         Dim d = Path.Combine(Path.GetTempPath(), "hpm-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(d)
@@ -41,27 +37,4 @@ Module TestProject
         header(&H14) = 2
         File.WriteAllBytes(lnk, header.Concat(infoBytes).Concat(New Byte(3) {}).ToArray())
     End Sub
-
-    Public Function CallPrivate(target As Object, name As String, ParamArray args() As Object) As Object
-        Return target.GetType().GetMethod(name, Hidden).Invoke(target, args)
-    End Function
-
-    Public Function Field(target As Object, name As String) As Object
-        Return target.GetType().GetField(name, Hidden).GetValue(target)
-    End Function
-
-    ''' <summary>Runs act on the next form of type T that a modal loop shows; act closes it.</summary>
-    Public Function WhenShown(Of T As Form)(act As Action(Of T)) As Timer
-        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(o) Not before.Contains(o))
-                                If f IsNot Nothing AndAlso f.Visible Then
-                                    tm.Stop()
-                                    act(f)
-                                End If
-                            End Sub
-        tm.Start()
-        Return tm
-    End Function
 End Module

@@ -2,7 +2,7 @@ Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>A folder of .tsv files made for one test, and the calls that reach private members.</summary>
+''' <summary>A folder of .tsv files made for one test, and the program's command line.</summary>
 Module TestFolder
     Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
@@ -18,31 +18,4 @@ Module TestFolder
         GetType(ApplicationServices.ConsoleApplicationBase).GetField("arguments", Hidden) _
             .SetValue(Global.TsvEdit.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(args))
     End Sub
-
-    Public Function CallPrivate(target As Object, name As String, ParamArray args() As Object) As Object
-        Return target.GetType().GetMethod(name, Hidden).Invoke(target, args)
-    End Function
-
-    Public Function Field(target As Object, name As String) As Object
-        Dim t = target.GetType()
-        While t.GetField(name, Hidden) Is Nothing
-            t = t.BaseType
-        End While
-        Return t.GetField(name, Hidden).GetValue(target)
-    End Function
-
-    ''' <summary>Runs act on the next form of type T that a modal loop shows; act closes it.</summary>
-    Public Function WhenShown(Of T As Form)(act As Action(Of T)) As Timer
-        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(o) Not before.Contains(o))
-                                If f IsNot Nothing AndAlso f.Visible Then
-                                    tm.Stop()
-                                    act(f)
-                                End If
-                            End Sub
-        tm.Start()
-        Return tm
-    End Function
 End Module
