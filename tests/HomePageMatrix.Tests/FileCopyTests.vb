@@ -4,39 +4,25 @@ Public Class FileCopyTests
     ''' and one copy setting from src to dst, shaped by setup.
     ''' </summary>
     Private Shared Function NewCopyProject(setup As Action(Of DataRow)) As String
-        Dim d = NewFolder("site")
-        Global.HomePageMatrix.My.MySettings.Default.projectsFolder = d
-        Global.HomePageMatrix.My.MySettings.Default.selectIX = 0
-        Dim site = Path.Combine(d, "site")
+        Dim site = NewSite(Sub(c)
+                               c.Krow("checkファイル複写") = "True"
+                               With c.TbF.Rows(0)
+                                   .Item("名前") = "copy"
+                                   .Item("元フォルダ") = "src"
+                                   .Item("先フォルダ") = "dst"
+                               End With
+                               setup(c.TbF.Rows(0))
+                           End Sub)
         For Each f In {"trip.2010.jpg", "b.txt", Path.Combine("ver.2", "c.txt"), Path.Combine("sub", "d.txt")}
             Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(site, "src", f)))
             File.WriteAllText(Path.Combine(site, "src", f), f)
         Next
-        Dim c As New C設定(New 設定DataSet)
-        c.Read("")
-        c.Krow("checkファイル複写") = "True"
-        With c.TbF.Rows(0)
-            .Item("名前") = "copy"
-            .Item("元フォルダ") = "src"
-            .Item("先フォルダ") = "dst"
-        End With
-        setup(c.TbF.Rows(0))
-        c.write(Path.Combine(site, "project.xml"))
         Return site
     End Function
 
     Private Shared Function OpenCopyWindow() As formファイル複写
-        Dim f = Global.HomePageMatrix.My.MyProject.Forms.FormMain
-        f.Show()
-        f.タブ.SelectedIndex = 1
-        f.Buttonファイル複写.PerformClick()
-        Return Global.HomePageMatrix.My.MyProject.Forms.formファイル複写
+        Return OpenFromMain(Of formファイル複写)(Function(f) f.Buttonファイル複写)
     End Function
-
-    Private Shared Sub CloseAll()
-        Global.HomePageMatrix.My.MyProject.Forms.formファイル複写.Close()
-        Global.HomePageMatrix.My.MyProject.Forms.FormMain.Close()
-    End Sub
 
     Private Shared Function Lines(file As String) As String()
         Return IO.File.ReadAllText(file).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).OrderBy(Function(s) s).ToArray()

@@ -5,11 +5,18 @@ Public Class HtmlTests
     ''' A projects folder with one project "site": images a.jpg and b.png with a caption dictionary
     ''' and a table list.tsv, templates with @.tsv, and one HTML profile over the images.
     ''' </summary>
-    Private Shared Function NewSite() As String
-        Dim d = NewFolder(Path.Combine("site", "img"), Path.Combine("site", "tpl"), Path.Combine("site", "out"))
-        Global.HomePageMatrix.My.MySettings.Default.projectsFolder = d
-        Global.HomePageMatrix.My.MySettings.Default.selectIX = 0
-        Dim site = Path.Combine(d, "site")
+    Private Shared Function NewAlbum() As String
+        Dim site = NewSite(Sub(c)
+                               c.Krow("checkHTML生成") = "True"
+                               With c.DatasetA1.Tables("A設定").Rows(0)
+                                   .Item("参照フォルダ") = "img"
+                                   .Item("原型フォルダ") = "tpl"
+                                   .Item("生成フォルダ") = "out"
+                               End With
+                           End Sub)
+        For Each folder In {"img", "tpl", "out"}
+            Directory.CreateDirectory(Path.Combine(site, folder))
+        Next
         Using b As New Bitmap(80, 60)
             b.Save(Path.Combine(site, "img", "a.jpg"), Imaging.ImageFormat.Jpeg)
         End Using
@@ -19,15 +26,6 @@ Public Class HtmlTests
         File.WriteAllText(Path.Combine(site, "img", "caption.tsv"), "a" & vbTab & "Alpha" & vbCrLf & "b" & vbTab & "Beta" & vbCrLf)
         File.WriteAllText(Path.Combine(site, "img", "list.tsv"), "p1" & vbTab & "First" & vbCrLf & "p2" & vbTab & "Second" & vbCrLf & "p3" & vbTab & "Third" & vbCrLf)
         File.WriteAllText(Path.Combine(site, "tpl", "@.tsv"), "title" & vbTab & "My Album" & vbCrLf & "nested" & vbTab & "[%title]!" & vbCrLf)
-        Dim c As New C設定(New 設定DataSet)
-        c.Read("")
-        c.Krow("checkHTML生成") = "True"
-        With c.DatasetA1.Tables("A設定").Rows(0)
-            .Item("参照フォルダ") = "img"
-            .Item("原型フォルダ") = "tpl"
-            .Item("生成フォルダ") = "out"
-        End With
-        c.write(Path.Combine(site, "project.xml"))
         Return site
     End Function
 
@@ -41,11 +39,7 @@ Public Class HtmlTests
 
     ''' <summary>The HTML window as FormMain opens it, on the first project.</summary>
     Private Shared Function OpenHtmlWindow() As FormHTML生成
-        Dim f = Global.HomePageMatrix.My.MyProject.Forms.FormMain
-        f.Show()
-        f.タブ.SelectedIndex = 1
-        f.ButtonHTML生成.PerformClick()
-        Return Global.HomePageMatrix.My.MyProject.Forms.FormHTML生成
+        Return OpenFromMain(Of FormHTML生成)(Function(f) f.ButtonHTML生成)
     End Function
 
     Private Shared Sub Generate()
@@ -57,14 +51,9 @@ Public Class HtmlTests
         CloseAll()
     End Sub
 
-    Private Shared Sub CloseAll()
-        Global.HomePageMatrix.My.MyProject.Forms.FormHTML生成.Close()
-        Global.HomePageMatrix.My.MyProject.Forms.FormMain.Close()
-    End Sub
-
     <Fact>
     Public Sub ProfileOverImagesGivesOnePagePerImageAndAnIndexWithAListing()
-        Dim site = NewSite()
+        Dim site = NewAlbum()
         Template(site, "index.html", "<h1>[%title]</h1><ul>" & vbCrLf & "[%*0" & vbCrLf & "LI:<li><a href=""[%].html"">[%:caption|[%]]</a></li>" & vbCrLf & "]</ul>")
         Template(site, "[%].html", "<h1>[%title] [%_max]</h1><img src=""../img/[%.name]"" width=""[%.width]"" height=""[%.height]"">" &
                  "<p>[%:caption|[%]]</p><a href=""[%-].html"">prev</a><a href=""[%+].html"">next</a>")
@@ -86,7 +75,7 @@ Public Class HtmlTests
 
     <Fact>
     Public Sub ProfileOverATableGivesOnePagePerRowWithNavigation()
-        Dim site = NewSite()
+        Dim site = NewAlbum()
         Dim c As New C設定(New 設定DataSet)
         c.Read(Path.Combine(site, "project.xml"))
         c.DatasetA1.Tables("A設定").Rows(0)("参照種別") = "list.tsv"
@@ -99,7 +88,7 @@ Public Class HtmlTests
 
     <Fact>
     Public Sub BatchGeneratesEveryProfileAndMainBatchRunsIt()
-        Dim site = NewSite()
+        Dim site = NewAlbum()
         Template(site, "t.html", "[%title]")
         Dim h = OpenHtmlWindow()
         h.Button追加.PerformClick()
@@ -132,7 +121,7 @@ Public Class HtmlTests
 
     <Fact>
     Public Sub ChosenTemplatesRunMakesOnlyThoseAndMinimalUpdateFollowsTheDictionary()
-        Dim site = NewSite()
+        Dim site = NewAlbum()
         Template(site, "t.html", "[%title]")
         Template(site, "u.html", "[%title]")
         Dim h = OpenHtmlWindow()
@@ -161,7 +150,7 @@ Public Class HtmlTests
 
     <Fact>
     Public Sub TemplateErrorsReachTheLogPage()
-        Dim site = NewSite()
+        Dim site = NewAlbum()
         Dim logPage = Path.Combine(My.Application.Info.DirectoryPath, "error", "log.html")
         For Each body In {"[%title] [%unknown]", "[%title"}
             File.Delete(logPage)
@@ -184,7 +173,7 @@ Public Class HtmlTests
 
     ''' <summary>One page t.html generated from body; the first image is the page's own item.</summary>
     Private Shared Function Expand(body As String, Optional prepare As Action(Of String) = Nothing) As String
-        Dim site = NewSite()
+        Dim site = NewAlbum()
         If prepare IsNot Nothing Then prepare(site)
         Template(site, "t.html", body)
         Generate()

@@ -16,45 +16,31 @@ Public Class ImageTests
     ''' preset from pics to small: frame 200, the mark at a quarter size at the bottom right, PNG output.
     ''' </summary>
     Private Shared Function NewImageProject(setup As Action(Of DataRow)) As String
-        Dim d = NewFolder("site")
-        Global.HomePageMatrix.My.MySettings.Default.projectsFolder = d
-        Global.HomePageMatrix.My.MySettings.Default.selectIX = 0
-        Dim site = Path.Combine(d, "site")
+        Dim site = NewSite(Sub(c)
+                               c.Krow("check画像複写") = "True"
+                               With c.DatasetA1.Tables("pcopy定義").Rows(0)
+                                   .Item("ReadFolder") = "pics"
+                                   .Item("WriteFolder") = "small"
+                                   .Item("透かしマーク指示") = True
+                                   .Item("MarkFile") = "mark.png"
+                                   .Item("表示率") = 100
+                                   .Item("マーク位置横") = 100
+                                   .Item("作成画像種別") = "png"
+                                   .Item("Exif複写") = False
+                                   .Item("サブフォルダも処理") = False
+                               End With
+                               setup(c.DatasetA1.Tables("pcopy定義").Rows(0))
+                           End Sub)
         Picture(Path.Combine(site, "pics", "a.jpg"), 400, 300, Color.White, ImageFormat.Jpeg)
         Picture(Path.Combine(site, "pics", "b.png"), 200, 400, Color.White, ImageFormat.Png)
         Picture(Path.Combine(site, "pics", "sub", "c.jpg"), 100, 100, Color.White, ImageFormat.Jpeg)
         Picture(Path.Combine(site, "mark.png"), 40, 40, Color.Red, ImageFormat.Png)
-        Dim c As New C設定(New 設定DataSet)
-        c.Read("")
-        c.Krow("check画像複写") = "True"
-        With c.DatasetA1.Tables("pcopy定義").Rows(0)
-            .Item("ReadFolder") = "pics"
-            .Item("WriteFolder") = "small"
-            .Item("透かしマーク指示") = True
-            .Item("MarkFile") = "mark.png"
-            .Item("表示率") = 100
-            .Item("マーク位置横") = 100
-            .Item("作成画像種別") = "png"
-            .Item("Exif複写") = False
-            .Item("サブフォルダも処理") = False
-        End With
-        setup(c.DatasetA1.Tables("pcopy定義").Rows(0))
-        c.write(Path.Combine(site, "project.xml"))
         Return site
     End Function
 
     Private Shared Function OpenImageWindow() As Form縮小画像作成
-        Dim f = Global.HomePageMatrix.My.MyProject.Forms.FormMain
-        f.Show()
-        f.タブ.SelectedIndex = 1
-        f.Button画像複写.PerformClick()
-        Return Global.HomePageMatrix.My.MyProject.Forms.Form縮小画像作成
+        Return OpenFromMain(Of Form縮小画像作成)(Function(f) f.Button画像複写)
     End Function
-
-    Private Shared Sub CloseAll()
-        Global.HomePageMatrix.My.MyProject.Forms.Form縮小画像作成.Close()
-        Global.HomePageMatrix.My.MyProject.Forms.FormMain.Close()
-    End Sub
 
     Private Shared Function SizeOf(file As String) As Size
         Using b As New Bitmap(file)

@@ -4,39 +4,25 @@ Public Class LetterTests
     ''' one writing to out/a, shaped by setup.
     ''' </summary>
     Private Shared Function NewLetterProject(setup As Action(Of DataRow)) As String
-        Dim d = NewFolder("site")
-        Global.HomePageMatrix.My.MySettings.Default.projectsFolder = d
-        Global.HomePageMatrix.My.MySettings.Default.selectIX = 0
-        Dim site = Path.Combine(d, "site")
+        Dim site = NewSite(Sub(c)
+                               c.Krow("checkファイル複写") = "True"
+                               With c.DatasetA1.Tables("M文字画像").Rows(0)
+                                   .Item("辞書ファイル") = "words\a\dict.tsv"
+                                   .Item("出力フォルダ") = "out\a"
+                                   .Item("反復区分") = "0 指定ファイル・フォルダで処理"
+                               End With
+                               setup(c.DatasetA1.Tables("M文字画像").Rows(0))
+                           End Sub)
         For Each f In {"a", "b"}
             Directory.CreateDirectory(Path.Combine(site, "words", f))
             File.WriteAllText(Path.Combine(site, "words", f, "dict.tsv"), f & "1" & vbTab & "Hello" & vbCrLf & f & "2" & vbTab & "World" & vbCrLf)
         Next
-        Dim c As New C設定(New 設定DataSet)
-        c.Read("")
-        c.Krow("checkファイル複写") = "True"
-        With c.DatasetA1.Tables("M文字画像").Rows(0)
-            .Item("辞書ファイル") = "words\a\dict.tsv"
-            .Item("出力フォルダ") = "out\a"
-            .Item("反復区分") = "0 指定ファイル・フォルダで処理"
-        End With
-        setup(c.DatasetA1.Tables("M文字画像").Rows(0))
-        c.write(Path.Combine(site, "project.xml"))
         Return site
     End Function
 
     Private Shared Function OpenLetterWindow() As Form文字画像
-        Dim f = Global.HomePageMatrix.My.MyProject.Forms.FormMain
-        f.Show()
-        f.タブ.SelectedIndex = 1
-        f.Button文字画像作成.PerformClick()
-        Return Global.HomePageMatrix.My.MyProject.Forms.Form文字画像
+        Return OpenFromMain(Of Form文字画像)(Function(f) f.Button文字画像作成)
     End Function
-
-    Private Shared Sub CloseAll()
-        Global.HomePageMatrix.My.MyProject.Forms.Form文字画像.Close()
-        Global.HomePageMatrix.My.MyProject.Forms.FormMain.Close()
-    End Sub
 
     Private Shared Function Job(site As String) As DataSet
         Dim ds As New DataSetLetter

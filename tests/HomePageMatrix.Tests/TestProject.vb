@@ -37,4 +37,34 @@ Module TestProject
         header(&H14) = 2
         File.WriteAllBytes(lnk, header.Concat(infoBytes).Concat(New Byte(3) {}).ToArray())
     End Sub
+    ''' <summary>
+    ''' A projects folder holding one project "site", selected at the next start, with the project.xml that
+    ''' setup shapes from the defaults; returns the project's folder.
+    ''' </summary>
+    Public Function NewSite(setup As Action(Of C設定)) As String
+        Dim d = NewFolder("site")
+        Global.HomePageMatrix.My.MySettings.Default.projectsFolder = d
+        Global.HomePageMatrix.My.MySettings.Default.selectIX = 0
+        Dim c As New C設定(New 設定DataSet)
+        c.Read("")
+        setup(c)
+        c.write(Path.Combine(d, "site", "project.xml"))
+        Return Path.Combine(d, "site")
+    End Function
+
+    ''' <summary>The window that a button on FormMain's 構成 tab opens, as the user opens it.</summary>
+    Public Function OpenFromMain(Of T As Form)(button As Func(Of FormMain, Button)) As T
+        Dim f = Global.HomePageMatrix.My.MyProject.Forms.FormMain
+        f.Show()
+        f.タブ.SelectedIndex = 1
+        button(f).PerformClick()
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>Closes the open windows, the last opened first, so that FormMain saves the project last.</summary>
+    Public Sub CloseAll()
+        For Each f In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+            f.Close()
+        Next
+    End Sub
 End Module
