@@ -220,6 +220,7 @@ Public Class FormHTML生成
 
     Private Sub ComboBox一括指定_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox一括指定.SelectedIndexChanged
         Me.TextBox処理対象階層.Text = Me.ComboBox一括指定.Text
+        Text書込(Me.TextBox処理対象階層)
     End Sub
 
     Private Sub Button設定削除_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button設定削除.Click

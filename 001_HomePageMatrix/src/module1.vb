@@ -1089,6 +1089,7 @@ Module Module1
             If .ShowDialog() = DialogResult.OK Then
 
                 TextBoxフォルダ.Text = 相対パス確定(.SelectedPath)
+                Text書込(TextBoxフォルダ)
             End If
         End With
     End Sub
@@ -1105,6 +1106,7 @@ Module Module1
 
             If .ShowDialog() = DialogResult.OK Then
                 TextBoxファイル.Text = 相対パス確定(.FileName)
+                Text書込(TextBoxファイル)
             End If
         End With
     End Sub
@@ -1130,7 +1132,13 @@ Module Module1
         If fileName.Length > 0 Then
             'ドロップ先がテキストボックスでなくても、エラーは発生しない
             textBox.Text = 相対パス確定(fileName(0))
+            Text書込(textBox)
         End If
+    End Sub
+
+    'コードで設定したTextを連結先の行へ書き込む(Monoの連結は検証時にしか書き込まない)
+    Public Sub Text書込(ByVal textBox As TextBox)
+        If textBox.DataBindings("Text") IsNot Nothing Then textBox.DataBindings("Text").WriteValue()
     End Sub
 
     'Dragエンターイベントを利用したテキストボックスへの部分入力のための関数

@@ -100,8 +100,8 @@ Public Class HtmlTests
         Dim drop As New DataObject(DataFormats.FileDrop, {Path.Combine(site, "out2")})
         CallPrivate(h, "TextBox生成フォルダ_DragDrop", h.TextBox生成フォルダ, New DragEventArgs(drop, 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
         Assert.Equal("out2", h.TextBox生成フォルダ.Text)
-        ' Leaving each box writes it to the profile.
-        For Each box In {h.TextBox参照フォルダ, h.TextBox原型フォルダ, h.TextBox生成フォルダ}
+        ' Leaving a typed box writes it to the profile; the drop has written its own.
+        For Each box In {h.TextBox参照フォルダ, h.TextBox原型フォルダ}
             box.DataBindings("Text").WriteValue()
         Next
         h.Button一括処理.PerformClick()
@@ -117,6 +117,26 @@ Public Class HtmlTests
         Assert.True(File.Exists(Path.Combine(site, "out", "t.html")))
         Assert.True(File.Exists(Path.Combine(site, "out2", "t.html")))
         f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DroppedFolderAndChosenTargetStayWithTheirProfileAndAreSaved()
+        Dim site = NewAlbum()
+        Dim h = OpenHtmlWindow()
+        h.Button追加.PerformClick()
+        h.ListBoxMain.SelectedIndex = 0
+        Dim drop As New DataObject(DataFormats.FileDrop, {Path.Combine(site, "tpl")})
+        CallPrivate(h, "TextBox生成フォルダ_DragDrop", h.TextBox生成フォルダ, New DragEventArgs(drop, 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
+        h.ComboBox一括指定.SelectedIndex = 1
+        h.ListBoxMain.SelectedIndex = 1
+        h.ListBoxMain.SelectedIndex = 0
+        Assert.Equal("tpl", h.TextBox生成フォルダ.Text)
+        Assert.Equal("2 子フォルダ群", h.TextBox処理対象階層.Text)
+        CloseAll()
+        Dim c As New C設定(New 設定DataSet)
+        c.Read(Path.Combine(site, "project.xml"))
+        Assert.Equal("tpl", c.DatasetA1.Tables("A設定").Rows(0)("生成フォルダ"))
+        Assert.Equal("2 子フォルダ群", c.DatasetA1.Tables("A設定").Rows(0)("処理対象階層"))
     End Sub
 
     <Fact>
