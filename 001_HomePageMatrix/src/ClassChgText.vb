@@ -38,25 +38,11 @@ Public Class ClassChgText
         End If
         OS.Chg(Mid(text, P, b - P))
 
-        ' Nested "[%" … "]" pairs are counted as 文字列分離.toEndKako does.
-        Dim ネスト As Integer = 0
-        Dim e As Integer = b + 2
-        While e <= Len(text)
-            Select Case Mid(text, e, 1)
-                Case "]"
-                    If ネスト = 0 Then
-                        P = e + 1
-                        Return Mid(text, b + 1, e - b - 1)
-                    End If
-                    ネスト -= 1
-                Case "["
-                    If Mid(text, e + 1, 1) = "%" Then
-                        ネスト += 1
-                        e += 1
-                    End If
-            End Select
-            e += 1
-        End While
+        Dim e As Integer = 文字列分離.toEndKako(text, b + 2)
+        If e <= Len(text) Then
+            P = e + 1
+            Return Mid(text, b + 1, e - b - 1)
+        End If
         対応する括弧が無い = True
         P = Len(text) + 1
         Return Mid(text, b + 1)

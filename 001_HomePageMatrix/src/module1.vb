@@ -805,8 +805,7 @@ Module Module1
                     Case "["
                         If Mid(txt, p + 1, 1) = "%" Then
                             抽象表現 = True
-                            p += 2
-                            toEndKako()
+                            p = toEndKako(txt, p + 2)
                         End If
 
                     ' The separator is compared with a single character, so only its first
@@ -841,21 +840,22 @@ Module Module1
 
 
         ''' <summary>
-        ''' Leaves p on the "]" that closes the block; the caller's p += 1 then steps past it. A
+        ''' Returns the position of the "]" that closes the block whose text starts at p, or
+        ''' Len(txt) + 1 when it is unclosed; the caller's p += 1 then steps past it. A
         ''' plain "]" closes a block, and a "[%" inside one raises the nesting level.
         ''' </summary>
-        Private Sub toEndKako()
+        Public Shared Function toEndKako(ByVal txt As String, ByVal p As Integer) As Integer
             Dim ネスト As Integer
 
             ネスト = 0
             While True
-                If p > pe Then Exit Sub
+                If p > Len(txt) Then Return p
                 Dim s As String
                 s = Mid(txt, p, 1)
                 Select Case s
                     Case "]"
                         If ネスト = 0 Then
-                            Exit Sub
+                            Return p
                         Else
                             ネスト -= 1
                         End If
@@ -871,7 +871,7 @@ Module Module1
 
                 p += 1
             End While
-        End Sub
+        End Function
     End Class
 
     Public Sub フォルダ内ファイル消去(ByVal フォルダパス As String)
