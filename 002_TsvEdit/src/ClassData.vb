@@ -13,7 +13,8 @@ Public Class ClassDATA
 
     Public Function item(row As Integer, col As Integer) As String
         If row >= 0 AndAlso row < 行数 AndAlso col >= 0 AndAlso col < 列数 Then
-            Return Dt.Rows(row).Item(col)
+            ' An unset cell holds DBNull, which ToString turns into "".
+            Return Dt.Rows(row).Item(col).ToString
         Else
             Return ""
         End If
@@ -40,9 +41,9 @@ Public Class ClassDATA
         If r.Length = 0 Then Exit Sub
 
         t1 = Split(r(0), Chr(9))
+        ' The first line sets the column count; single-column files are not loaded and leave it as it was.
+        If t1.Length <= 1 Then Exit Sub
         列数 = t1.Length
-        ' The first line sets the column count; single-column files are not loaded.
-        If 列数 <= 1 Then Exit Sub
 
         newTable(列数)
 
@@ -70,7 +71,7 @@ Public Class ClassDATA
         For i = 0 To 行数 - 1
 
             For j = 0 To 列数 - 1
-                test = Dt.Rows(i)(j)
+                test = Dt.Rows(i)(j).ToString
                 ' An unset entry has length 0; strict < keeps the first of equally long texts.
                 If Len(最大長文字(j)) < Len(test) Then
                     最大長文字(j) = test
@@ -107,8 +108,9 @@ Public Class ClassDATA
         mx = Dt.Columns.Count - 1
 
         Dim Datarow As DataRow
-        ' AcceptChanges clears HasChanges, so チェック保存 will not ask again after this save.
+        ' AcceptChanges clears HasChanges and save指示 is reset, so チェック保存 will not ask again after this save.
         Dt.AcceptChanges()
+        save指示 = False
         For Each Datarow In Dt.Rows
             ' With 3 columns mx is 2: columns 0 and 1 end with a tab, column 2 with CRLF.
             For c = 0 To mx - 1
@@ -131,6 +133,7 @@ Public Class ClassDATA
         For j = 0 To 列数 - 1
             Dt.Rows(ix)(j) = ""
         Next
+        行数 = 行数 + 1
     End Sub
     Public Sub 削除(ix As Integer)
         Dt.Rows(ix).Delete()
@@ -138,5 +141,6 @@ Public Class ClassDATA
         ' HasChanges, so save指示 must flag the change.
         Dt.AcceptChanges()
         save指示 = True
+        行数 = 行数 - 1
     End Sub
 End Class

@@ -27,8 +27,9 @@ Public Class FormFiles
     Private Sub リスト表示()
         Me.Text = フォルダ
         ' This is the 1-based Mid start just past the folder and its separator. For "C:\data"
-        ' (length 7) it is 9, so "C:\data\a.tsv" is listed as "a.tsv".
-        Dim 開始位置 As Integer = Len(フォルダ) + 2
+        ' (length 7) it is 9, so "C:\data\a.tsv" is listed as "a.tsv"; a separator that ends the
+        ' folder, as in "C:\", is not counted twice.
+        Dim 開始位置 As Integer = Len(フォルダ.TrimEnd(Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar)) + 2
         Dim di() As String = System.IO.Directory.GetDirectories(フォルダ)
         With ListBox1
             .Items.Clear()
@@ -41,7 +42,13 @@ Public Class FormFiles
 
         ' The search is recursive, so file entries can carry subfolder paths relative to the
         ' current folder.
-        Dim fi() = Directory.GetFiles(フォルダ, "*.tsv", SearchOption.AllDirectories)
+        Dim fi() As String
+        Try
+            fi = Directory.GetFiles(フォルダ, "*.tsv", SearchOption.AllDirectories)
+        Catch ex As UnauthorizedAccessException
+            ' A subfolder that may not be read stops the recursive search, so only this folder's files are listed.
+            fi = Directory.GetFiles(フォルダ, "*.tsv")
+        End Try
 
         ' Answering Yes leaves only the folder entries listed and skips resizing.
         If fi.Length >= 1000 Then
@@ -82,6 +89,8 @@ Public Class FormFiles
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         Dim buf As String = ListBox1.Text
+        ' Clearing the list while an entry is selected comes here with no entry.
+        If buf = "" Then Exit Sub
         If Mid(buf, 1, 1) = ">" Then
             buf = Mid(buf, 2)
             フォルダ = Path.Combine(フォルダ, buf)

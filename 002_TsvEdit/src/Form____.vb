@@ -11,7 +11,13 @@ Public Class Form番号加工
     Private Sub 実行()
         Dim i_file As String
         ' Every .tsv below the folder is rewritten in place after a single confirmation.
-        Dim files() = Directory.GetFiles(フォルダ, "*.tsv", SearchOption.AllDirectories)
+        Dim files() As String
+        Try
+            files = Directory.GetFiles(フォルダ, "*.tsv", SearchOption.AllDirectories)
+        Catch ex As UnauthorizedAccessException
+            ' A subfolder that may not be read stops the recursive search, so only this folder's files are rewritten.
+            files = Directory.GetFiles(フォルダ, "*.tsv")
+        End Try
         If MessageBox.Show(files.Length & " 個の .tsvファイルを書き換えます", "実行確認",
 MessageBoxButtons.OKCancel, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.OK Then
 
@@ -19,6 +25,8 @@ MessageBoxButtons.OKCancel, MessageBoxIcon.Information) = System.Windows.Forms.D
                 ' Reading and writing with the same Encoding.Default keeps each file in the system
                 ' code page.
                 i_file = Module1.TextRead(buf, System.Text.Encoding.Default)
+                ' A file that could not be read is left as it is.
+                If i_file Is Nothing Then Continue For
                 i_file = file加工(i_file)
                 Module1.TextWrite(buf, i_file, System.Text.Encoding.Default)
 
@@ -43,11 +51,11 @@ MessageBoxButtons.OKCancel, MessageBoxIcon.Information) = System.Windows.Forms.D
 
                 Dim cnt As Integer = D.Length
                 If cnt > 0 Then
-                    ' Only a numeric first column changes, converted to Integer and then
-                    ' formatted, so "7" with "000" becomes "007".
+                    ' Only a numeric first column changes, converted to Decimal and then
+                    ' formatted, so "7" with "000" becomes "007" and "1.5" becomes "001.5".
                     If IsNumeric(D(0)) Then
-                        Dim num As Integer = Val(D(0))
-                        D(0) = Format(num, f)
+                        Dim num As Decimal = CDec(D(0))
+                        D(0) = Format(num, f & ".############################")
                         Dim sum As New System.Text.StringBuilder
 
                         ' Columns are rejoined with tabs between them, with no tab after the last.

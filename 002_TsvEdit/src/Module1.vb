@@ -3,7 +3,7 @@ Imports System.IO
 Module Module1
 
     ''' <summary>
-    ''' Errors are shown in a message box, not thrown, and the caller then gets an empty string.
+    ''' Errors are shown in a message box, not thrown, and the caller then gets Nothing.
     ''' </summary>
     Public Function TextRead(ByVal filepath As String, ByVal Encoding As System.Text.Encoding) As String
         Dim str_R As String = ""
@@ -16,6 +16,7 @@ Module Module1
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "textRead Err")
+            str_R = Nothing
         End Try
 
         Return str_R

@@ -15,6 +15,7 @@ Public Class ClassDataTests
         Assert.Equal("b", t.item(1, 1))
         Assert.Equal("", t.item(1, 2))
         Assert.Equal(DBNull.Value, t.Dt.Rows(2)(1))
+        Assert.Equal("", t.item(2, 1))
         Assert.Null(Load("only" & vbCrLf & "one" & vbCrLf).Dt)
     End Sub
 
@@ -23,7 +24,9 @@ Public Class ClassDataTests
         Dim t = Load("1" & vbTab & "a" & vbCrLf & "2" & vbTab & "b" & vbCrLf)
         t.挿入(1)
         t.Dt.Rows(1)(0) = "new"
+        Assert.Equal("b", t.item(2, 1))
         t.削除(0)
+        Assert.Equal("", t.item(2, 0))
         Dim p = Path.Combine(TestFolder.Make(), "out.tsv")
         t.保存(p)
         Assert.Equal("new" & vbTab & vbCrLf & "2" & vbTab & "b" & vbCrLf, File.ReadAllText(p))
@@ -39,12 +42,12 @@ Public Class ClassDataTests
         Using WhenShown(Of Form番号加工)(Sub(fm)
                                           Assert.Equal(d, fm.Text)
                                           fm.ComboBox書式.Text = "000"
-                                          result = CallPrivate(fm, "file加工", "1" & vbTab & "A" & vbTab & "x" & vbCrLf & "x" & vbTab & "B" & vbCrLf & vbCrLf & "12" & vbCrLf)
+                                          result = CallPrivate(fm, "file加工", "1" & vbTab & "A" & vbTab & "x" & vbCrLf & "x" & vbTab & "B" & vbCrLf & vbCrLf & "12" & vbCrLf & "1.5" & vbCrLf & "1,234" & vbCrLf & "3000000000" & vbCrLf)
                                           fm.Close()
                                       End Sub)
             f.TSVファイル番号加工ToolStripMenuItem.PerformClick()
         End Using
         f.Close()
-        Assert.Equal("001" & vbTab & "A" & vbTab & "x" & vbCrLf & "x" & vbTab & "B" & vbCrLf & vbCrLf & "012" & vbCrLf, result)
+        Assert.Equal("001" & vbTab & "A" & vbTab & "x" & vbCrLf & "x" & vbTab & "B" & vbCrLf & vbCrLf & "012" & vbCrLf & "001.5" & vbCrLf & "1234" & vbCrLf & "3000000000" & vbCrLf, result)
     End Sub
 End Class

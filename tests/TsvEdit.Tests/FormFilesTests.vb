@@ -18,6 +18,12 @@ Public Class FormFilesTests
             Assert.Equal(d, f.Text)
             Assert.Equal(3, f.ListBox1.Items.Count)
         End Using
+        ' A folder given with its closing separator lists the same entries.
+        SetArgs(d & Path.DirectorySeparatorChar)
+        Using f As New FormFiles
+            f.Show()
+            Assert.Equal(">sub", f.ListBox1.Items(0))
+        End Using
     End Sub
 
     <Fact>
