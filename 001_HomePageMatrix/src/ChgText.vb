@@ -34,9 +34,9 @@ Public Class ChgText
             End Using
         Catch
             MsgBox(Err.Description)
+            text = ""
         End Try
-        ' P is reset even when reading fails, so the previous template text is read again from the
-        ' start.
+        ' A failed read leaves no text, so nothing of the previous template is given again.
         P = 1
     End Sub
 

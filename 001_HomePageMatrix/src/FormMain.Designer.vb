@@ -326,7 +326,7 @@ Partial Class FormMain
         Me.CheckBox文字画像作成.BackColor = System.Drawing.SystemColors.Control
         Me.CheckBox文字画像作成.Checked = True
         Me.CheckBox文字画像作成.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox文字画像作成.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "checkファイル複写", True))
+        Me.CheckBox文字画像作成.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "check文字画像作成", True))
         Me.CheckBox文字画像作成.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.CheckBox文字画像作成.ForeColor = System.Drawing.SystemColors.ControlText
         Me.CheckBox文字画像作成.Location = New System.Drawing.Point(173, 96)

@@ -62,7 +62,7 @@ Public Class Form文字画像
         If 一括指令 Then
             With ListBox1
                 ProgressBar1.Visible = True
-                ProgressBar1.Maximum = .Items.Count - 1
+                ProgressBar1.Maximum = Math.Max(.Items.Count - 1, 0)
                 For i As Integer = 0 To .Items.Count - 1
                     ProgressBar1.Value = i
                     .SelectedIndex = i
@@ -84,7 +84,7 @@ Public Class Form文字画像
 
         パス = IO.Path.Combine(Let受け渡しフォルダ, "exec.letjob")
 
-        LetO.write(パス)
+        If Not LetO.write(パス) Then Exit Sub
 
 
         処理実行(パス)
@@ -214,15 +214,17 @@ Public Class Form文字画像
             infotbl.Rows.Add(newrow)
         End Sub
 
-        Public Sub write(設定ファイルパス)
+        Public Function write(設定ファイルパス) As Boolean
             Try
                 Using file As New System.IO.StreamWriter(設定ファイルパス, False, System.Text.Encoding.Default)
                     ds1.WriteXml(file)
                 End Using
             Catch ex As Exception
                 MsgBox(ex.Message, , "letterOut write")
+                Return False
             End Try
-        End Sub
+            Return True
+        End Function
 
 
     End Class

@@ -107,9 +107,6 @@ Public Class Form縮小画像作成
     End Sub
 
     Public Sub 実行処理()
-        ' Clearing here means the summary after 一括作成 counts only the last preset run.
-        LOG.clear()
-
         透かしマーク指示 = Me.CheckBox透かしマーク指示.Checked
         表示率 = NumericUpDown表示率.Value * 0.01
         マーク位置率横 = Numericマーク位置横.Value * 0.01
@@ -167,6 +164,7 @@ Public Class Form縮小画像作成
 
 
         If Readfolder = 生成フォルダ Then
+            If 透かしマーク指示 Then btmMK.Dispose()
             警告("処理対象フォルダと生成フォルダが同じです。")
             Exit Sub
         End If
@@ -273,7 +271,7 @@ Public Class Form縮小画像作成
             If 処理すべき Then
                 縮小画像作成(処理ファイル, 生成ファイル)
                 '更新日設定
-                File.SetLastWriteTime(生成ファイル, 更新日元)
+                If File.Exists(生成ファイル) Then File.SetLastWriteTime(生成ファイル, 更新日元)
             End If
         Next
         If CheckBoxサブフォルダも処理.Checked Then
@@ -304,7 +302,9 @@ Public Class Form縮小画像作成
         Dim factor As Double = 縮小率計算(sx, sy, 120)
         ' The preview uses the same frame type and enlargement rule with a 120-pixel frame.
         Dim sme As Image = srcBtm.GetThumbnailImage(sx * factor, sy * factor, Nothing, System.IntPtr.Zero)
+        Dim 前表示 As Image = PictureBox2.Image
         PictureBox2.Image = sme
+        If 前表示 IsNot Nothing Then 前表示.Dispose()
         PictureBox2.Refresh()
         Me.Text = MakeFilePath
 
@@ -642,7 +642,7 @@ Public Class Form縮小画像作成
 
     Private Sub Button上移動_Click(sender As System.Object, e As System.EventArgs) Handles Button上移動.Click
         Dim 選択位置 = ListBox1.SelectedIndex
-        If 選択位置 < 0 Then Exit Sub
+        If 選択位置 <= 0 Then Exit Sub
         A設定.moveUp("C", 選択位置)
         ListBox1.SelectedIndex = 選択位置 - 1
     End Sub

@@ -985,6 +985,8 @@ Class Html生成
         Dim s As String, a As String, b As String
         For Each s In s1
             Select Case s
+                Case ""
+                    ' No option, as in "[%$file]", leaves the text as it is.
                 Case "br"
                     行頭末付加(doc, "", "<br>")
                 Case "br /"
@@ -1375,8 +1377,10 @@ Class Html生成
             Return item(row, CInt(ix))
         End Function
         Public Function item(ByVal row As Integer, ByVal col As Integer) As String
-            If row >= 0 AndAlso row < Dt.Rows.Count AndAlso col >= 0 AndAlso col < 列数 Then
-                Return CStr(Dv.Item(row).Item(col))
+            ' Rows are counted in the view, which a filter may make shorter than the table; a cell
+            ' that its line left unset holds DBNull, which ToString turns into "".
+            If row >= 0 AndAlso row < Dv.Count AndAlso col >= 0 AndAlso col < 列数 Then
+                Return Dv.Item(row).Item(col).ToString
             Else
                 Return ""
             End If
@@ -1393,9 +1397,8 @@ Class Html生成
             If rows.Length = 0 Then Exit Sub
             rowx = Split(rows(0), vbTab)
             列数 = rowx.Length
-            ' The first line fixes the column count. With fewer than two tab-separated fields no
-            ' table is created.
-            If 列数 <= 1 Then Exit Sub
+            ' The first line fixes the column count; a single column makes a one-column table.
+            If 列数 < 1 Then Exit Sub
             newTable(列数)
 
             For i As Integer = 0 To rows.Length - 1

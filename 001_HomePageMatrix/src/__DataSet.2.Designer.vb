@@ -222,6 +222,8 @@ Partial Public Class 設定DataSet
         
         Private columncheckHTML生成 As Global.System.Data.DataColumn
         
+        Private columncheck文字画像作成 As Global.System.Data.DataColumn
+        
         Private column出力文字種別 As Global.System.Data.DataColumn
         
         Private column入力文字種別 As Global.System.Data.DataColumn
@@ -405,6 +407,7 @@ Partial Public Class 設定DataSet
             Me.columncheckファイル複写 = MyBase.Columns("checkファイル複写")
             Me.columncheck画像複写 = MyBase.Columns("check画像複写")
             Me.columncheckHTML生成 = MyBase.Columns("checkHTML生成")
+            Me.columncheck文字画像作成 = MyBase.Columns("check文字画像作成")
             Me.column出力文字種別 = MyBase.Columns("出力文字種別")
             Me.column入力文字種別 = MyBase.Columns("入力文字種別")
             Me.column辞書文字種別 = MyBase.Columns("辞書文字種別")
@@ -433,9 +436,12 @@ Partial Public Class 設定DataSet
             MyBase.Columns.Add(Me.columnHtml生成ID)
             Me.columnindexhtmlPath = New Global.System.Data.DataColumn("indexhtmlPath", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnindexhtmlPath)
+            Me.columncheck文字画像作成 = New Global.System.Data.DataColumn("check文字画像作成", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncheck文字画像作成)
             Me.columncheckファイル複写.DefaultValue = CType("False",String)
             Me.columncheck画像複写.DefaultValue = CType("False",String)
             Me.columncheckHTML生成.DefaultValue = CType("False",String)
+            Me.columncheck文字画像作成.DefaultValue = CType("False",String)
             Me.column出力文字種別.DefaultValue = CType("Default",String)
             Me.column入力文字種別.DefaultValue = CType("Default",String)
             Me.column辞書文字種別.DefaultValue = CType("Default",String)

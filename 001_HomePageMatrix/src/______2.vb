@@ -203,9 +203,10 @@ Public Class ログ管理
             Dim m As Int32 = 1
             Dim text = sourceText(j)
             ' Each search starts at the previous hit, so the notations are matched in order and
-            ' the last one gives the 1-based error position.
+            ' the last one gives the 1-based error position; one not found gives 0.
             For i = 0 To i番号決定(j)
                 m = InStr(m, text, 抽象表記(i, j))
+                If m = 0 Then Exit For
             Next
             Return m
         End Function

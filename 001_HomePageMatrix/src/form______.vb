@@ -25,6 +25,7 @@ Public Class formファイル複写
     Dim C辞書を作成する As Boolean
     Dim C分割して辞書を作成する As Boolean
     Dim 複写数 As Integer
+    Dim 中断指示 As Boolean
 
     Dim サブフォルダ処理 As Boolean = True
 
@@ -62,6 +63,7 @@ Public Class formファイル複写
 
     Public Sub 一括処理()
         複写数 = 0
+        中断指示 = False
         Dim i As Integer
         With ListBox1
             ProgressBar1.Visible = True
@@ -82,6 +84,7 @@ Public Class formファイル複写
                 If CheckBox一括処理対象.Checked Then
                     複写処理()
                 End If
+                If 中断指示 Then Exit For
 
             Next
             ProgressBar1.Visible = False
@@ -97,6 +100,7 @@ Public Class formファイル複写
     Private Sub Button複写実行_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button複写実行.Click
 
         複写数 = 0
+        中断指示 = False
         複写処理()
 
         System.Media.SystemSounds.Asterisk.Play()
@@ -235,12 +239,13 @@ Public Class formファイル複写
                         Me.Text = 複写数 & " files Copyed"
 
                     Catch ex As Exception
-                        ' Yes abandons only this folder. Its dictionaries, deletion and subfolders
-                        ' are skipped, but the caller goes on with its next subfolder.
+                        ' Yes stops the whole copy: this folder's dictionaries, deletion and
+                        ' subfolders are skipped, and so are the callers' next folders and settings.
                         If MessageBox.Show(newName & vbCrLf & ex.Message & vbCrLf & "中断しますか？", _
                                            "FileCopy Error", MessageBoxButtons.YesNo, _
                                            MessageBoxIcon.Error, _
                                            MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
+                            中断指示 = True
                             Exit Sub
                         End If
 
@@ -329,6 +334,7 @@ Public Class formファイル複写
 
                 '-------------- サブフォルダの再帰処理
                 複写sub(str, path新)
+                If 中断指示 Then Exit Sub
 
                 ファイル番号 = ファイル番号 + 1
             Next

@@ -233,16 +233,15 @@ Module Module1
                         ' Denominators 10, 100 and 1000 are shown as decimals (28/10 gives 2.8).
                         ' Otherwise an exact division is shown whole (4/1 gives 4), a numerator
                         ' dividing the denominator becomes a unit fraction (10/1250 gives 1/125),
-                        ' and anything else stays as n/d (3/7).
+                        ' and anything else, a zero denominator too, stays as n/d (3/7, 0/0).
                         Select Case 分母
                             Case 10, 100, 1000
                                 Dim v As Double
                                 v = 分子 / 分母
                                 設定value = v.ToString
+                            Case 0
+                                設定value = 分子 & "/" & 分母
                             Case Else
-                                ' A zero denominator makes Mod throw here; the outer Catch then
-                                ' shows a message and the loop stops, so gazinfo keeps only the
-                                ' items added before that property.
                                 If 分子 Mod 分母 = 0 Then
                                     Dim v As Double
                                     v = 分子 / 分母
@@ -648,7 +647,7 @@ Module Module1
         End Sub
         Public Sub Read(ByVal 設定filePath As String)
 
-            ' A missing or unreadable file leaves the tables empty, and read errors are ignored;
+            ' A missing or unreadable file leaves the tables empty, and a read error is shown;
             ' the defaults below then give every table at least one row and set Krow.
             Me.DatasetA1.Clear()
 
@@ -660,6 +659,7 @@ Module Module1
                         Me.DatasetA1.ReadXml(Sr)
                     End Using
                 Catch ex As Exception
+                    MsgBox(ex.Message, , "設定read")
                 End Try
             End If
             If Me.TbK.Rows.Count = 0 Then Me.Kadd()
@@ -934,12 +934,12 @@ Module Module1
     Public Sub ProcessStartEdit(ByVal 処理対象path As String)
         ' This call is outside the Try, so a missing association throws to the caller.
         Dim edit As String = FindAssociatedExecutableFile(処理対象path, "edit")
-        ' Only the exact text " %1" is removed; a quoted "%1" or other arguments would stay in the
-        ' program name.
-        edit = Replace(edit, " %1", "")
+        ' The "%1" placeholder, quoted or not, and the quotes around the program are removed.
+        edit = Replace(Replace(edit, " ""%1""", ""), " %1", "").Trim(""""c)
 
         Try
-            System.Diagnostics.Process.Start(edit, 処理対象path)
+            ' Quoted so a path containing spaces stays one argument.
+            System.Diagnostics.Process.Start(edit, chr34(処理対象path))
         Catch ex As Exception
             ' ファイルが存在しない等の場合を想定
             MsgBox(ex.Message)
@@ -1049,7 +1049,7 @@ Module Module1
         相対パス化2 = u1.MakeRelativeUri(u2).ToString()
 
         'URLデコードして半角スラッシュは円記号に変換(\\→\に変換)
-        相対パス化2 = HttpUtility.UrlDecode(相対パス化2).Replace("/"c, "\"c)
+        相対パス化2 = Uri.UnescapeDataString(相対パス化2).Replace("/"c, "\"c)
         If Right(相対パス化2, 1) = "\" Then
             相対パス化2 = 相対パス化2.Substring(0, Len(相対パス化2) - 1)
         End If

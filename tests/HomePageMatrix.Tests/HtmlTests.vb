@@ -80,10 +80,13 @@ Public Class HtmlTests
         c.Read(Path.Combine(site, "project.xml"))
         c.DatasetA1.Tables("A設定").Rows(0)("参照種別") = "list.tsv"
         c.write(Path.Combine(site, "project.xml"))
-        Template(site, "[%].html", "[%]=[%.B] no=[%.#00] prev=[%-] next=[%+] in=[%.]/[%..] [%*0" & vbCrLf & "LI:[%]" & vbCrLf & "HIT:*[%]*" & vbCrLf & "]")
+        Template(site, "[%].html", "[%]=[%.B] no=[%.#00] prev=[%-] next=[%+] in=[%.]/[%..] [%*0" & vbCrLf & "LI:[%]" & vbCrLf & "HIT:*[%]*" & vbCrLf & "]" &
+                 "[%*0" & vbCrLf & "LI:<[%-]>" & vbCrLf & "FILTER:A = 'p1']")
         Generate()
-        Assert.Contains("p2=Second no=02 prev=p1 next=p3 in=img/site p1" & vbCrLf & "*p2*" & vbCrLf & vbCrLf & "p3" & vbCrLf, Page(site, "p2.html"))
+        Assert.Contains("p2=Second no=02 prev=p1 next=p3 in=img/site p1" & vbCrLf & "*p2*" & vbCrLf & vbCrLf & "p3" & vbCrLf & "<p1>", Page(site, "p2.html"))
+        ' In a filtered listing the page's previous item lies past the one row left, so it is empty.
         Assert.Contains("p3=Third no=03 prev=p2 next=p1", Page(site, "p3.html"))
+        Assert.Contains("<>", Page(site, "p3.html"))
     End Sub
 
     <Fact>
@@ -169,6 +172,43 @@ Public Class HtmlTests
     End Sub
 
     <Fact>
+    Public Sub DoubleClickedTemplateOpensInTheEditorRegisteredForIt()
+        Dim site = NewAlbum()
+        Template(site, "my page.html", "")
+        Dim tool = Path.Combine(NewFolder(), "my editor.sh")
+        Dim got = tool & ".out"
+        File.WriteAllText(tool, "#!/bin/sh" & vbLf & "printf '[%s]' ""$@"" > """ & got & ".tmp"" && mv """ & got & ".tmp"" """ & got & """" & vbLf)
+        Process.Start("chmod", "+x """ & tool & """").WaitForExit()
+        Dim reg = Microsoft.Win32.Registry.ClassesRoot
+        Using k = reg.CreateSubKey(".html")
+            k.SetValue("", "htmlfile")
+        End Using
+        Using k = reg.CreateSubKey("htmlfile\shell\edit\command")
+            k.SetValue("", """" & tool & """ ""%1""")
+        End Using
+        Try
+            OpenHtmlWindow().Button詳細実行.PerformClick()
+            Dim chooser = Global.HomePageMatrix.My.MyProject.Forms.Form処理対象
+            chooser.ListBox原型ファイルリスト.ClearSelected()
+            chooser.ListBox原型ファイルリスト.SelectedItem = "my page.html"
+            ' A failed start is shown in a message box; closing it lets the assertion report it.
+            Using WhenShown(Of Form)(Sub(box) box.Close())
+                CallPrivate(chooser, "ListBox原型ファイルリスト_MouseDoubleClick", chooser.ListBox原型ファイルリスト, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+            End Using
+            For i = 1 To 50
+                If File.Exists(got) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            CloseAll()
+            Assert.True(File.Exists(got))
+            Assert.Equal("[" & Path.Combine(site, "tpl", "my page.html") & "]", File.ReadAllText(got))
+        Finally
+            reg.DeleteSubKeyTree(".html")
+            reg.DeleteSubKeyTree("htmlfile")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TemplateErrorsReachTheLogPage()
         Dim site = NewAlbum()
         Dim logPage = Path.Combine(My.Application.Info.DirectoryPath, "error", "log.html")
@@ -214,20 +254,28 @@ Public Class HtmlTests
     Public Sub ListingsSortFilterTabulateAndListOtherFilesThenLeaveTheItemsWhole()
         Dim r = Expand("[%*3" & vbCrLf & "SORT:name DESC]|[%*0" & vbCrLf & "LI:[%]" & vbCrLf & "FILTER:name LIKE 'a*']|" &
                        "[%*0" & vbCrLf & "LI:[%.name]" & vbCrLf & "FILES:\img\*.png]|" &
-                       "[%*0" & vbCrLf & "LI:[%]" & vbCrLf & "FILES:\img\list.tsv" & vbCrLf & "SORT:A DESC" & vbCrLf & "FILTER:A <> 'p2']|[%+]")
+                       "[%*0" & vbCrLf & "LI:[%]" & vbCrLf & "FILES:\img\list.tsv" & vbCrLf & "SORT:A DESC" & vbCrLf & "FILTER:A <> 'p2']|[%+]|" &
+                       "[%*0" & vbCrLf & "LI:[%.A]=[%.B]" & vbCrLf & "FILES:\img\short.tsv]|[%*0" & vbCrLf & "LI:[%.A]" & vbCrLf & "FILES:\img\single.tsv]",
+                       Sub(site)
+                           File.WriteAllText(Path.Combine(site, "img", "short.tsv"), "n1" & vbTab & "One" & vbCrLf & "n2" & vbCrLf)
+                           File.WriteAllText(Path.Combine(site, "img", "single.tsv"), "s1" & vbCrLf & "s2" & vbCrLf)
+                       End Sub)
         Dim parts = r.Split("|"c)
         Assert.Equal("<tr>" & vbCrLf & "<td>b</td>" & vbCrLf & "<td>a</td>" & vbCrLf & "<td>　</td>" & vbCrLf & "</tr>" & vbCrLf, parts(0))
         Assert.Equal("a" & vbCrLf, parts(1))
         Assert.Equal("b.png" & vbCrLf, parts(2))
         Assert.Equal("p3" & vbCrLf & "p1" & vbCrLf, parts(3))
         Assert.Contains(parts(4), {"a", "b"})
+        ' A row shorter than the first gives "" for its missing column, and a one-column table is listed.
+        Assert.Equal("n1=One" & vbCrLf & "n2=" & vbCrLf, parts(5))
+        Assert.Equal("s1" & vbCrLf & "s2" & vbCrLf, parts(6))
     End Sub
 
     <Fact>
     Public Sub FunctionsChoicesIncludesArithmeticAndFileInformation()
-        Assert.Equal("abc|bcd|def|ef|a+b+c|007|ABC|y|same|2|line1<br>" & vbCrLf & "line2<br>|20|40|" & Date.Now.Year,
+        Assert.Equal("abc|bcd|def|ef|a+b+c|007|ABC|y|same|2|line1<br>" & vbCrLf & "line2<br>|line1" & vbCrLf & "line2|20|40|" & Date.Now.Year,
             Expand("[%_left:abcdef,3]|[%_mid:abcdef,2,3]|[%_mid:abcdef,4]|[%_right:abcdef,2]|[%_replace:a-b-c,-,+]|[%_format:7,000]|[%_conv:abc,Uppercase]|" &
-                   "[%,2,x,y,z]|[%,[%!a=a],same,diff]|[%!a=b]|[%$inc.txt|br]|[%#=(2+3)*4]|[%?'\img\a.jpg][%?.width/2]|[%?.date:yyyy]",
+                   "[%,2,x,y,z]|[%,[%!a=a],same,diff]|[%!a=b]|[%$inc.txt|br]|[%$inc.txt]|[%#=(2+3)*4]|[%?'\img\a.jpg][%?.width/2]|[%?.date:yyyy]",
                    Sub(site) File.WriteAllText(Path.Combine(site, "tpl", "inc.txt"), "line1" & vbCrLf & "line2")))
     End Sub
 End Class

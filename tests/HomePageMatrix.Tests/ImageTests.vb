@@ -51,9 +51,14 @@ Public Class ImageTests
     <Fact>
     Public Sub PresetResizesIntoTheFrameWithTheMarkInTheChosenType()
         Dim site = NewImageProject(Sub(r) Return)
+        ' A picture that cannot be read is logged and left out; the run goes on.
+        File.WriteAllText(Path.Combine(site, "pics", "bad.jpg"), "not a picture")
         Dim w = OpenImageWindow()
-        w.Button実行.PerformClick()
+        Using WhenShown(Of Form)(Sub(box) box.Close())
+            w.Button実行.PerformClick()
+        End Using
         Assert.Equal("2件の画像を作成しました", w.Text)
+        Assert.False(File.Exists(Path.Combine(site, "small", "bad.png")))
         CloseAll()
         Dim a = Path.Combine(site, "small", "a.png")
         Using b As New Bitmap(a)
@@ -83,18 +88,21 @@ Public Class ImageTests
         Dim site = NewImageProject(Sub(r) r("一括処理対象") = False)
         Dim c As New C設定(New 設定DataSet)
         c.Read(Path.Combine(site, "project.xml"))
-        c.Cadd("2")
-        With c.DatasetA1.Tables("pcopy定義").Rows(1)
-            .Item("ReadFolder") = "pics"
-            .Item("WriteFolder") = "small2"
-            .Item("Exif複写") = False
-            .Item("サブフォルダも処理") = False
-        End With
+        For Each n In {2, 3}
+            c.Cadd(n.ToString)
+            With c.DatasetA1.Tables("pcopy定義").Rows(n - 1)
+                .Item("ReadFolder") = "pics"
+                .Item("WriteFolder") = "small" & n
+                .Item("Exif複写") = False
+                .Item("サブフォルダも処理") = False
+            End With
+        Next
         c.write(Path.Combine(site, "project.xml"))
         Dim w = OpenImageWindow()
         w.Size = New Size(900, 400)
         w.Button一括実行.PerformClick()
-        Assert.Equal("2件の画像を作成しました", w.Text)
+        ' The summary counts every preset of the batch.
+        Assert.Equal("4件の画像を作成しました", w.Text)
         w.Close()
         Assert.Equal(New Size(900, 400), Global.HomePageMatrix.My.Settings.画像作成windowSize)
         Assert.False(Directory.Exists(Path.Combine(site, "small")))

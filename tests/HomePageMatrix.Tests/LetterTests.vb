@@ -5,7 +5,7 @@ Public Class LetterTests
     ''' </summary>
     Private Shared Function NewLetterProject(setup As Action(Of DataRow)) As String
         Dim site = NewSite(Sub(c)
-                               c.Krow("checkファイル複写") = "True"
+                               c.Krow("check文字画像作成") = "True"
                                With c.DatasetA1.Tables("M文字画像").Rows(0)
                                    .Item("辞書ファイル") = "words\a\dict.tsv"
                                    .Item("出力フォルダ") = "out\a"
@@ -96,9 +96,21 @@ Public Class LetterTests
         Directory.Delete(Path.Combine(site, "out"), True)
         Dim f = Global.HomePageMatrix.My.MyProject.Forms.FormMain
         f.タブ.SelectedIndex = 0
+        Assert.True(f.CheckBox文字画像作成.Checked)
+        Assert.False(f.CheckBoxファイル複写.Checked)
         f.Button一括実行.PerformClick()
         f.Close()
         Assert.Equal({"a1.png", "a2.png"}, Pngs(Path.Combine(site, "out", "a")))
         Assert.Equal({"b1.png", "b2.png"}, Pngs(Path.Combine(site, "out", "b")))
+
+        ' With every preset deleted the batch sends an empty job.
+        Dim empty = OpenLetterWindow()
+        While empty.ListBox1.Items.Count > 0
+            empty.ListBox1.SelectedIndex = 0
+            empty.Button削除.PerformClick()
+        End While
+        empty.Button一括処理.PerformClick()
+        CloseAll()
+        Assert.Equal(0, Job(site).Tables("info").Rows.Count)
     End Sub
 End Class
