@@ -1398,7 +1398,6 @@ Class Html生成
             rowx = Split(rows(0), vbTab)
             列数 = rowx.Length
             ' The first line fixes the column count; a single column makes a one-column table.
-            If 列数 < 1 Then Exit Sub
             newTable(列数)
 
             For i As Integer = 0 To rows.Length - 1

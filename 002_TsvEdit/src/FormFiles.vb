@@ -42,13 +42,7 @@ Public Class FormFiles
 
         ' The search is recursive, so file entries can carry subfolder paths relative to the
         ' current folder.
-        Dim fi() As String
-        Try
-            fi = Directory.GetFiles(フォルダ, "*.tsv", SearchOption.AllDirectories)
-        Catch ex As UnauthorizedAccessException
-            ' A subfolder that may not be read stops the recursive search, so only this folder's files are listed.
-            fi = Directory.GetFiles(フォルダ, "*.tsv")
-        End Try
+        Dim fi() = tsvファイル一覧(フォルダ)
 
         ' Answering Yes leaves only the folder entries listed and skips resizing.
         If fi.Length >= 1000 Then

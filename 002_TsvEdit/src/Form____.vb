@@ -11,13 +11,7 @@ Public Class Form番号加工
     Private Sub 実行()
         Dim i_file As String
         ' Every .tsv below the folder is rewritten in place after a single confirmation.
-        Dim files() As String
-        Try
-            files = Directory.GetFiles(フォルダ, "*.tsv", SearchOption.AllDirectories)
-        Catch ex As UnauthorizedAccessException
-            ' A subfolder that may not be read stops the recursive search, so only this folder's files are rewritten.
-            files = Directory.GetFiles(フォルダ, "*.tsv")
-        End Try
+        Dim files() = tsvファイル一覧(フォルダ)
         If MessageBox.Show(files.Length & " 個の .tsvファイルを書き換えます", "実行確認",
 MessageBoxButtons.OKCancel, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.OK Then
 

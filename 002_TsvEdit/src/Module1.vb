@@ -22,6 +22,18 @@ Module Module1
         Return str_R
     End Function
 
+    ''' <summary>
+    ''' Every .tsv below the folder. A subfolder that may not be read stops the recursive search,
+    ''' and then only the folder's own files are given.
+    ''' </summary>
+    Public Function tsvファイル一覧(ByVal フォルダ As String) As String()
+        Try
+            Return Directory.GetFiles(フォルダ, "*.tsv", SearchOption.AllDirectories)
+        Catch ex As UnauthorizedAccessException
+            Return Directory.GetFiles(フォルダ, "*.tsv")
+        End Try
+    End Function
+
     Public Sub TextWrite(ByVal 生成path As String, ByVal 内容 As String, ByVal Encoding As System.Text.Encoding)
         Try
             ' False overwrites the file instead of appending to it.
