@@ -85,8 +85,7 @@ Public Class ChgText
     ''' <returns>データ</returns>
     ''' -------------------------------------------
     Public Overrides Function ToString() As String
-        Dim s As String = OS.ToString()
-        Return s
+        Return OS.ToString()
     End Function
 
     ''' -------------------------------------------

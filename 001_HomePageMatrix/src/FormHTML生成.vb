@@ -14,7 +14,7 @@ Public Class FormHTML生成
     Public Form処理対象opened As Boolean
 
 
-    Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormHTML生成_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Both binding sources are pointed at the shared A設定.DatasetA1, not the 設定DataSet instance
         ' created in InitializeComponent.
         Me.A設定BindingSource.DataSource = A設定.DatasetA1
@@ -27,7 +27,7 @@ Public Class FormHTML生成
         Me.Form処理対象opened = False
 
     End Sub
-    Private Sub FormMain_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub FormHTML生成_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         'EndEditassinでｴﾗｰが起きるので、直下で実行
         ' Me.Validate（）　でもだめ
         Me.BindingSource基本.EndEdit()

@@ -14,7 +14,7 @@ Public Class FormMain
     Private fmファイル複写 As formファイル複写
     Private fm文字画像作成 As Form文字画像
     Private fm画像複写 As Form縮小画像作成
-    Private fmTML生成 As FormHTML生成
+    Private fmHTML生成 As FormHTML生成
 
     Private Sub FormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim m As Integer
@@ -87,12 +87,11 @@ Public Class FormMain
     Private Sub リストアップ()
         設定フォルダ群.Clear()
         With ListBoxProject
-            Dim d, f, l, t, 設定 As String
+            Dim d, l, t As String
             .Items.Clear()
 
             Dim dirs() As String = IO.Directory.GetDirectories(projectsフォルダ)
             For Each d In dirs
-                f = IO.Path.Combine(d, 設定ファイル名)
                 .Items.Add(" " & IO.Path.GetFileName(d))
                 設定フォルダ群.Add(d)
             Next
@@ -100,7 +99,6 @@ Public Class FormMain
             Dim files() As String = IO.Directory.GetFiles(projectsフォルダ, "*.lnk")
             For Each l In files
                 t = ショートカットターゲット獲得(l)
-                設定 = IO.Path.Combine(t, 設定ファイル名)
                 If IO.Directory.Exists(t) Then
                     .Items.Add(">" & IO.Path.GetFileNameWithoutExtension(l))
                     設定フォルダ群.Add(t)
@@ -237,14 +235,14 @@ Public Class FormMain
     End Sub
 
     Private Sub ListBoxProject_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBoxProject.SelectedIndexChanged
-        BotumSelect()
+        ButtonSelect()
     End Sub
 
     Private Sub タブ_SelectedIndexChanged(sender As Object, e As EventArgs) Handles タブ.SelectedIndexChanged
-        BotumSelect()
+        ButtonSelect()
     End Sub
 
-    Public Sub BotumSelect()
+    Public Sub ButtonSelect()
         Select Case タブ.SelectedIndex
             Case 0
                 Button説明書.Select()

@@ -1,6 +1,6 @@
 Public Class Formファイル複写設定B
 
-    Private Sub Formファイル複写設定A_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Formファイル複写設定B_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         visible設定()
     End Sub
 
@@ -8,7 +8,7 @@ Public Class Formファイル複写設定B
     ''' Both binding sources sit on the same F複写 table. EndEdit moves pending control edits into the
     ''' dataset row.
     ''' </summary>
-    Private Sub Formファイル複写設定A_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub Formファイル複写設定B_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         '設定を保存
         BindingSource1.EndEdit()
         BindingSource2.EndEdit()

@@ -37,7 +37,7 @@ Public Class Form縮小画像作成
     ''' Both sources are rebound to the shared settings dataset. The saved window size is clamped so
     ''' it never falls below MinimumSize.
     ''' </summary>
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form縮小画像作成_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         BindingSource1.DataSource = A設定.DatasetA1
         BindingSource2.DataSource = A設定.DatasetA1
         Dim s As Size = My.Settings.画像作成windowSize
@@ -49,7 +49,7 @@ Public Class Form縮小画像作成
     ''' <summary>
     ''' A caller sets 実行種別 to run once with the current preset and then close the form.
     ''' </summary>
-    Private Sub Form1_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
+    Private Sub Form縮小画像作成_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
         '呼び元から実行指示でスタートしたら実行したら終了
         If 実行種別 <> "" Then
             実行処理()
@@ -61,7 +61,7 @@ Public Class Form縮小画像作成
     ''' Closing is always cancelled while running. Answering Yes only sets the abort flag, so the
     ''' form must be closed again after the run stops.
     ''' </summary>
-    Private Sub Form1_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
+    Private Sub Form縮小画像作成_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
         If 実行中 Then
             Dim r As MsgBoxResult = MsgBox("実行中です。処理を中断しますか", MsgBoxStyle.YesNo, "終了確認")
             If r = MsgBoxResult.Yes Then

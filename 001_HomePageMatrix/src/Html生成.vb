@@ -828,7 +828,7 @@ Class Html生成
             End Try
 
 
-            羅列F.readFolder(folder, (fpath))
+            羅列F.readFolder(folder, fpath)
             If 羅列F.setSort(sort) = False Then Return ""
             羅列F.setFilter(filter)
             羅列数 = 羅列F.行数()
@@ -930,8 +930,6 @@ Class Html生成
             Exit Sub
         End If
         調査F.readFolder(Path.GetDirectoryName(cmdpath), Path.GetFileName(cmdpath))
-        Dim row As Integer
-        row = 調査F.行数()
 
     End Sub
     ''' <summary>
@@ -1374,7 +1372,7 @@ Class Html生成
             Dim ix As Integer
             ix = AAtoN(col)
             If ix < 0 Then ix = 0
-            Return item(row, CInt(ix))
+            Return item(row, ix)
         End Function
         Public Function item(ByVal row As Integer, ByVal col As Integer) As String
             ' Rows are counted in the view, which a filter may make shorter than the table; a cell

@@ -25,7 +25,6 @@ Public Class ログ管理
         エラーがあった = True
     End Sub
     Public Function MakeErrorHtml() As Boolean
-        Dim msg = New ErrorMsg
         Dim s As String = ""
         Dim i As Int32
 
@@ -168,7 +167,7 @@ Public Class ログ管理
         Const j限度 = 5
         Dim sErrorMsg As String
 
-        Public sourceText() As String = New String(5) {}
+        Public sourceText() As String = New String(j限度) {}
 
         Dim 抽象表記(i限度, j限度) As String
         Dim i番号(j限度) As Int32
