@@ -103,7 +103,7 @@ Public Class ClassDATA
     End Sub
     Public Sub 保存(path As String)
         Dim Sb As New System.Text.StringBuilder
-        Dim r, c, mx As Integer
+        Dim c, mx As Integer
 
         mx = Dt.Columns.Count - 1
 

@@ -4,7 +4,7 @@ Public Class FormData
     Public tsvPath As String
     Dim 表 As New ClassDATA
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Stored sizes of 100 or less, such as zero, keep the designer size.
         If My.Settings.width > 100 Then Me.Width = My.Settings.width
         If My.Settings.height > 100 Then Me.Height = My.Settings.height

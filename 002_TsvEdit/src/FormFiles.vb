@@ -9,9 +9,9 @@ Public Class FormFiles
         argPath = "D:\A 創作\web\趣味人\web\pic"
         ' When several arguments are given, only the last one is used; with none, the default path
         ' above stays.
-        For Each AAA As String In My.Application.CommandLineArgs
+        For Each arg As String In My.Application.CommandLineArgs
 
-            argPath = AAA
+            argPath = arg
         Next
         ' A .tsv argument opens the editor modally and then closes this form, so the folder list
         ' is never shown.
@@ -63,13 +63,13 @@ Public Class FormFiles
     End Sub
 
     Private Sub 横幅算出()
-        Dim A As Integer = 0
-        For Each aaa In ListBox1.Items
-            A = Math.Max(A, TextRenderer.MeasureText(CStr(aaa), ListBox1.Font).Width)
+        Dim 最大幅 As Integer = 0
+        For Each item In ListBox1.Items
+            最大幅 = Math.Max(最大幅, TextRenderer.MeasureText(CStr(item), ListBox1.Font).Width)
         Next
         ' A fixed 40-pixel margin is added to the widest measured item.
-        A += 40
-        Me.Width = A
+        最大幅 += 40
+        Me.Width = 最大幅
     End Sub
     Private Sub 縦幅算出()
         Dim min As Integer
@@ -175,13 +175,13 @@ Public Class FormFiles
     End Sub
 
     Private Sub Button上階層_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button上階層.Click
-        Dim yama As String = Path.GetDirectoryName(フォルダ)
+        Dim 親フォルダ As String = Path.GetDirectoryName(フォルダ)
         ' GetDirectoryName returns Nothing for a root, and Nothing equals "" in a VB string
         ' comparison, so going up stops at the root.
-        If yama = "" Then
+        If 親フォルダ = "" Then
             Return
         End If
-        フォルダ = yama
+        フォルダ = 親フォルダ
         リスト表示()
     End Sub
 

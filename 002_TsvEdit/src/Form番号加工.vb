@@ -9,20 +9,20 @@ Public Class Form番号加工
     End Sub
 
     Private Sub 実行()
-        Dim i_file As String
+        Dim 内容 As String
         ' Every .tsv below the folder is rewritten in place after a single confirmation.
         Dim files() = tsvファイル一覧(フォルダ)
         If MessageBox.Show(files.Length & " 個の .tsvファイルを書き換えます", "実行確認",
 MessageBoxButtons.OKCancel, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.OK Then
 
-            For Each buf As String In files
+            For Each tsvFile As String In files
                 ' Reading and writing with the same Encoding.Default keeps each file in the system
                 ' code page.
-                i_file = Module1.TextRead(buf, System.Text.Encoding.Default)
+                内容 = Module1.TextRead(tsvFile, System.Text.Encoding.Default)
                 ' A file that could not be read is left as it is.
-                If i_file Is Nothing Then Continue For
-                i_file = file加工(i_file)
-                Module1.TextWrite(buf, i_file, System.Text.Encoding.Default)
+                If 内容 Is Nothing Then Continue For
+                内容 = file加工(内容)
+                Module1.TextWrite(tsvFile, 内容, System.Text.Encoding.Default)
 
             Next
         End If
