@@ -310,7 +310,7 @@ Partial Class FormMain
         Me.CheckBoxファイル複写.BackColor = System.Drawing.SystemColors.Control
         Me.CheckBoxファイル複写.Checked = True
         Me.CheckBoxファイル複写.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBoxファイル複写.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "checkファイル複写", True))
+        Me.CheckBoxファイル複写.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "checkファイル複写", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CheckBoxファイル複写.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.CheckBoxファイル複写.ForeColor = System.Drawing.SystemColors.ControlText
         Me.CheckBoxファイル複写.Location = New System.Drawing.Point(173, 60)
@@ -326,7 +326,7 @@ Partial Class FormMain
         Me.CheckBox文字画像作成.BackColor = System.Drawing.SystemColors.Control
         Me.CheckBox文字画像作成.Checked = True
         Me.CheckBox文字画像作成.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox文字画像作成.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "check文字画像作成", True))
+        Me.CheckBox文字画像作成.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "check文字画像作成", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CheckBox文字画像作成.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.CheckBox文字画像作成.ForeColor = System.Drawing.SystemColors.ControlText
         Me.CheckBox文字画像作成.Location = New System.Drawing.Point(173, 96)
@@ -342,7 +342,7 @@ Partial Class FormMain
         Me.CheckBoxHTML生成.BackColor = System.Drawing.SystemColors.Control
         Me.CheckBoxHTML生成.Checked = True
         Me.CheckBoxHTML生成.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBoxHTML生成.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "checkHTML生成", True))
+        Me.CheckBoxHTML生成.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "checkHTML生成", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CheckBoxHTML生成.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.CheckBoxHTML生成.ForeColor = System.Drawing.SystemColors.ControlText
         Me.CheckBoxHTML生成.Location = New System.Drawing.Point(173, 168)
@@ -358,7 +358,7 @@ Partial Class FormMain
         Me.CheckBox画像複写.BackColor = System.Drawing.SystemColors.Control
         Me.CheckBox画像複写.Checked = True
         Me.CheckBox画像複写.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox画像複写.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "check画像複写", True))
+        Me.CheckBox画像複写.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本BindingSource, "check画像複写", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CheckBox画像複写.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.CheckBox画像複写.ForeColor = System.Drawing.SystemColors.ControlText
         Me.CheckBox画像複写.Location = New System.Drawing.Point(173, 132)

@@ -34,6 +34,31 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
+    Public Sub AProjectXmlWithoutTheLetterImageTickShowsItsOwnTicksAndKeepsThem()
+        Dim d = NewProjects()
+        For Each name In {"p1", "p2"}
+            Dim c As New C設定(New 設定DataSet)
+            c.Read("")
+            For Each check In {"check文字画像作成", "check画像複写", "checkHTML生成"}
+                c.Krow(check) = (name = "p1").ToString()
+            Next
+            c.Krow("checkファイル複写") = "True"
+            If name = "p2" Then c.Krow("check文字画像作成") = DBNull.Value
+            c.write(Path.Combine(d, name, "project.xml"))
+        Next
+        Dim f = Main()
+        f.Show()
+        f.ListBoxProject.SelectedItem = " p1"
+        f.ListBoxProject.SelectedItem = " p2"
+        Assert.Equal({True, False, False, False}, {f.CheckBoxファイル複写.Checked, f.CheckBox文字画像作成.Checked, f.CheckBox画像複写.Checked, f.CheckBoxHTML生成.Checked})
+        f.Close()
+        Dim xml = File.ReadAllText(Path.Combine(d, "p2", "project.xml"))
+        Assert.Contains("<check画像複写>False</check画像複写>", xml)
+        Assert.Contains("<checkHTML生成>False</checkHTML生成>", xml)
+        Assert.Contains("<checkファイル複写>True</checkファイル複写>", xml)
+    End Sub
+
+    <Fact>
     Public Sub NewProjectDialogCreatesTheFolderAndListsIt()
         Dim d = NewProjects()
         Dim f = Main()
