@@ -7,13 +7,14 @@ Public Class FormMainTests
         Return f.ListBoxProject.Items.Cast(Of String)().OrderBy(Function(s) s).ToArray()
     End Function
 
-    ''' <summary>p1 and p2 each get a project.xml whose index page is named after the folder.</summary>
-    Private Shared Function NewProjectsWithSettings() As String
+    ''' <summary>p1 and p2 each get a project.xml whose index page is named after the folder, shaped further by setup.</summary>
+    Private Shared Function NewProjectsWithSettings(Optional setup As Action(Of String, C設定) = Nothing) As String
         Dim d = NewProjects()
         For Each name In {"p1", "p2"}
             Dim c As New C設定(New 設定DataSet)
             c.Read("")
             c.Krow("indexhtmlPath") = name & ".html"
+            If setup IsNot Nothing Then setup(name, c)
             c.write(Path.Combine(d, name, "project.xml"))
         Next
         Return d
@@ -35,17 +36,13 @@ Public Class FormMainTests
 
     <Fact>
     Public Sub AProjectXmlWithoutTheLetterImageTickShowsItsOwnTicksAndKeepsThem()
-        Dim d = NewProjects()
-        For Each name In {"p1", "p2"}
-            Dim c As New C設定(New 設定DataSet)
-            c.Read("")
-            For Each check In {"check文字画像作成", "check画像複写", "checkHTML生成"}
-                c.Krow(check) = (name = "p1").ToString()
-            Next
-            c.Krow("checkファイル複写") = "True"
-            If name = "p2" Then c.Krow("check文字画像作成") = DBNull.Value
-            c.write(Path.Combine(d, name, "project.xml"))
-        Next
+        Dim d = NewProjectsWithSettings(Sub(name, c)
+                                            For Each check In {"check文字画像作成", "check画像複写", "checkHTML生成"}
+                                                c.Krow(check) = (name = "p1").ToString()
+                                            Next
+                                            c.Krow("checkファイル複写") = "True"
+                                            If name = "p2" Then c.Krow("check文字画像作成") = DBNull.Value
+                                        End Sub)
         Dim f = Main()
         f.Show()
         f.ListBoxProject.SelectedItem = " p1"
